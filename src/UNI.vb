@@ -1,0 +1,6 @@
+''' <summary>
+''' Layout lives in the designer half; this half adds no behaviour.
+''' </summary>
+Public Class UNI
+
+End Class
