@@ -306,6 +306,7 @@ Module Comboxd
                     .Profiles.Visible = True
                     .Label15.Visible = True
                     .MakerBox.Visible = False
+                    .Label24.Visible = False
                     .Label23.Visible = False
                     .Containerbox.Visible = True
                     .AcontBox.Visible = False

@@ -3,6 +3,13 @@ Module processes
     Public close As Boolean
     Public startupdate As Boolean
     Public listofextetions As New List(Of String)
+    Public extention As String
+    Public checkextetion As String
+    Public vcodec As String
+    Public Acodec As String
+    Public sizevar As String
+    Public Achannels As String
+    Public framerate As String
 
     Sub addcbox(ByVal cbox As ComboBox, ByVal codec As String)
         cbox.Items.Add(codec)

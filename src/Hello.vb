@@ -1,0 +1,63 @@
+''' <summary>
+''' The main window. Each selection handler hands on to its routine in Comboxd, which writes the
+''' argument strings in processes.
+''' </summary>
+Public Class Hello
+
+    Private Sub Hello_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ModeBox.SelectedItem = "Easy Mode"
+        Profiles.SelectedIndex = 0
+    End Sub
+
+    Private Sub ModeBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ModeBox.SelectedIndexChanged
+        ModeBoxSelectedIndexChanged(sender, e)
+    End Sub
+
+    Public Sub profiles_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Profiles.SelectedIndexChanged
+        ProfilesBoxSelectedIndexChanged(sender, e)
+    End Sub
+
+    Public Sub MakerBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    End Sub
+
+    Public Sub AcontBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles AcontBox.SelectedIndexChanged
+        AcontBoxSelectedIndexChanged()
+    End Sub
+
+    Public Sub ContainerBox_sI(sender As System.Object, e As System.EventArgs) Handles Containerbox.SelectedIndexChanged
+        ContainerboxSelectedIndexChanged(sender, e)
+    End Sub
+
+    Public Sub VideoCodec_sI(sender As System.Object, e As System.EventArgs) Handles VideoCodec.SelectedIndexChanged
+        VideoCodecSelectedIndexChanged(sender, e)
+    End Sub
+
+    Public Sub Audio_selecteditem(sender As System.Object, e As System.EventArgs) Handles AudioCodec.SelectedIndexChanged
+        AudioCodecSelectedIndexChanged()
+    End Sub
+
+    Public Sub ExtentionBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ExtentionBox.SelectedIndexChanged
+        ExtentionBoxSelectedIndexChanged()
+    End Sub
+
+    Public Sub SizeBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SizeBox.SelectedIndexChanged
+        SizeBoxSelectedIndexChanged()
+    End Sub
+
+    ''' <summary>
+    ''' Every size but the default passes the width and height boxes on, as typed under Custom.
+    ''' </summary>
+    Private Sub Size_ValueChanged(sender As System.Object, e As System.EventArgs) Handles WidthSize.ValueChanged, HeightSize.ValueChanged
+        If SizeBox.Text <> "Default (Same as source)" Then
+            sizevar = " -s " & WidthSize.Value & "x" & HeightSize.Value
+        End If
+    End Sub
+
+    Public Sub Channels_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ChannelsBox.SelectedIndexChanged
+        Achannels = " -ac " & ChannelsBox.Text.Split(" "c)(0)
+    End Sub
+
+    Public Sub FrameBox_index(sender As System.Object, e As System.EventArgs) Handles Framebox.SelectedIndexChanged
+        framerate = " -r " & Framebox.Text.Split(" "c)(0)
+    End Sub
+End Class
