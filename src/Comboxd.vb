@@ -488,6 +488,42 @@ Module Comboxd
         End With
     End Sub
 
+    ''' <summary>
+    ''' Device Mode's counterpart of ProfilesBoxSelectedIndexChanged, for MakerBox and DeviceBox:
+    ''' the maker picks the container and video codec, the device the size. Like the profile
+    ''' defaults, it acts only in its own mode.
+    ''' </summary>
+    Public Sub MakerBoxSelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+        With Hello
+            If Convert.ToString(.ModeBox.SelectedItem) <> "Device Mode" Then Exit Sub
+            Dim codec As String = ""
+            Select Case Convert.ToString(.MakerBox.SelectedItem)
+                Case "Apple"
+                    .Containerbox.SelectedItem = "MP4"
+                    codec = "H.264"
+                Case "Samsung"
+                    .Containerbox.SelectedItem = "MP4"
+                    codec = "MPEG 4 (Part 2)"
+                Case "Microsoft"
+                    .Containerbox.SelectedItem = "WMV"
+                    codec = "WM Video 8"
+            End Select
+            Select Case Convert.ToString(.DeviceBox.SelectedItem)
+                Case "Phone"
+                    .SizeBox.SelectedItem = "HD 480P"
+                Case "Tablet"
+                    .SizeBox.SelectedItem = "HD 720P"
+                Case "TV"
+                    .SizeBox.SelectedItem = "HD 1080P"
+            End Select
+            ' The container handler picks its own default codec, so the maker's codec comes last,
+            ' as the profile codecs do.
+            hi2(sender, e)
+            .VideoCodec.SelectedItem = codec
+            disablebox()
+        End With
+    End Sub
+
     Public Sub AcontBoxSelectedIndexChanged()
         With Hello
             Dim strarraycheck As String = Convert.ToString(.AcontBox.SelectedItem)

@@ -14,13 +14,18 @@ Public Class Hello
     End Sub
 
     Public Sub profiles_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Profiles.SelectedIndexChanged
+        followbox(ComboBox6, Profiles)
         ProfilesBoxSelectedIndexChanged(sender, e)
     End Sub
 
-    Public Sub MakerBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Public Sub MakerBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles MakerBox.SelectedIndexChanged, DeviceBox.SelectedIndexChanged
+        followbox(ComboBox2, MakerBox)
+        followbox(ComboBox3, DeviceBox)
+        MakerBoxSelectedIndexChanged(sender, e)
     End Sub
 
     Public Sub AcontBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles AcontBox.SelectedIndexChanged
+        followbox(ComboBox4, AcontBox)
         AcontBoxSelectedIndexChanged()
     End Sub
 
@@ -59,5 +64,18 @@ Public Class Hello
 
     Public Sub FrameBox_index(sender As System.Object, e As System.EventArgs) Handles Framebox.SelectedIndexChanged
         framerate = " -r " & Framebox.Text.Split(" "c)(0)
+    End Sub
+
+    Private Sub Timer7_Tick(sender As System.Object, e As System.EventArgs) Handles Timer7.Tick
+        carrybox(ComboBox6, Profiles)
+    End Sub
+
+    Private Sub Timer6_Tick(sender As System.Object, e As System.EventArgs) Handles Timer6.Tick
+        carrybox(ComboBox2, MakerBox)
+        carrybox(ComboBox3, DeviceBox)
+    End Sub
+
+    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
+        carrybox(ComboBox4, AcontBox)
     End Sub
 End Class

@@ -20,6 +20,25 @@ Module processes
     End Sub
 
     ''' <summary>
+    ''' Carries a quick box's choice into its main box, index for index, once it is made and
+    ''' differs from the main box's.
+    ''' </summary>
+    Sub carrybox(ByVal quick As ComboBox, ByVal main As ComboBox)
+        If quick.SelectedIndex <> -1 AndAlso quick.SelectedIndex <> main.SelectedIndex Then
+            main.SelectedIndex = quick.SelectedIndex
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets the quick box to the main box's index where the quick box holds that entry.
+    ''' </summary>
+    Sub followbox(ByVal quick As ComboBox, ByVal main As ComboBox)
+        If main.SelectedIndex < quick.Items.Count Then
+            quick.SelectedIndex = main.SelectedIndex
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Turns off all twelve conversion controls at once, including width and height.
     ''' </summary>
     Sub disablebox()
