@@ -66,6 +66,33 @@ Public Class Hello
         framerate = " -r " & Framebox.Text.Split(" "c)(0)
     End Sub
 
+    Private Sub BrowseButton_Click(sender As System.Object, e As System.EventArgs) Handles BrowseButton.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            InputFile.Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Joins the argument strings into one ffmpeg command line, runs ffmpeg on the input file and
+    ''' says whether the output file is there. An empty output folder means the input's own.
+    ''' </summary>
+    Private Sub ConvertButton_Click(sender As System.Object, e As System.EventArgs) Handles ConvertButton.Click
+        Dim folder As String = OutputFolder.Text
+        If folder = "" Then folder = IO.Path.GetDirectoryName(InputFile.Text)
+        Dim output As String = IO.Path.Combine(folder, IO.Path.GetFileNameWithoutExtension(InputFile.Text))
+        Dim arguments As String = "-y -i """ & InputFile.Text & """" & vcodec & sizevar & framerate &
+            " -b:v " & VideoBitrate.Value & "k" & Acodec & " -b:a " & AudioBitrate.Text & "k" &
+            Achannels & " -ar " & SampleBox.Text & " """ & output & extention
+        Using ffmpeg As Process = Process.Start(New ProcessStartInfo("ffmpeg", arguments) With {.UseShellExecute = False})
+            ffmpeg.WaitForExit()
+        End Using
+        If IO.File.Exists(output & checkextetion) Then
+            StatusLabel.Text = "Done: " & output & checkextetion
+        Else
+            StatusLabel.Text = "Conversion failed"
+        End If
+    End Sub
+
     Private Sub Timer7_Tick(sender As System.Object, e As System.EventArgs) Handles Timer7.Tick
         carrybox(ComboBox6, Profiles)
     End Sub
