@@ -480,10 +480,9 @@ Module Comboxd
                 Case "MP4 (H.264)"
                     .VideoCodec.SelectedItem = "H.264"
                     .VideoCodec_sI(sender, e)
-                    ' Visual Basic names ignore case, so acodec is the same field as Acodec. It is
-                    ' cleared after VideoCodec_sI has run, so whatever audio argument that chain
-                    ' set is dropped for this profile, and no -acodec argument remains.
-                    acodec = ""
+                    ' Acodec is cleared after VideoCodec_sI has run, so whatever audio argument
+                    ' that chain set is dropped for this profile, and no -acodec argument remains.
+                    Acodec = ""
             End Select
         End With
     End Sub
