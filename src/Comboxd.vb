@@ -7,8 +7,7 @@ Module Comboxd
     Public Sub AudioCodecSelectedIndexChanged()
         ' Convert.ToString returns an empty string when nothing is selected. No case matches then,
         ' and Acodec keeps its previous value, as it does for any unlisted name.
-        Dim AudioCodec As String = Convert.ToString(Hello.AudioCodec.SelectedItem)
-        Select Case AudioCodec
+        Select Case Convert.ToString(Hello.AudioCodec.SelectedItem)
             Case "AAC"
                 ' The built-in aac encoder is only accepted together with -strict experimental.
                 Acodec = " -acodec aac -strict experimental"
@@ -34,10 +33,9 @@ Module Comboxd
     End Sub
 
     Public Sub ExtentionBoxSelectedIndexChanged()
-        Dim strarraycheck As String = Convert.ToString(Hello.ExtentionBox.SelectedItem)
         ' Only these five extensions are mapped. Any other selection leaves extention and
         ' checkextetion as the container or format handler set them.
-        Select Case strarraycheck
+        Select Case Convert.ToString(Hello.ExtentionBox.SelectedItem)
             Case ".mpeg"
                 ' extention always carries a trailing double-quote character, and checkextetion
                 ' holds the same extension without it. Every branch in this module sets the two
@@ -64,8 +62,7 @@ Module Comboxd
             ' The extension list is emptied first, so a container that matches no case leaves it
             ' empty. Each case adds only the extensions valid for its container.
             clearcbox(.ExtentionBox)
-            Dim strarraycheck As String = Convert.ToString(.Containerbox.SelectedItem)
-            Select Case strarraycheck
+            Select Case Convert.ToString(.Containerbox.SelectedItem)
                 Case "MP4"
                     extention = ".mp4" &""""
                     checkextetion = ".mp4"
@@ -172,8 +169,7 @@ Module Comboxd
 
     Public Sub VideoCodecSelectedIndexChanged(sender As System.Object, e As System.EventArgs)
         With Hello
-            Dim strarraycheck As String = Convert.ToString(.VideoCodec.SelectedItem)
-            Select Case strarraycheck
+            Select Case Convert.ToString(.VideoCodec.SelectedItem)
                 Case "MPEG 4 (Part 2)"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "AAC")
@@ -423,10 +419,9 @@ Module Comboxd
 
     Public Sub ProfilesBoxSelectedIndexChanged(sender As System.Object, e As System.EventArgs)
         With Hello
-            Dim strarraycheck As String = Convert.ToString(.Profiles.SelectedItem)
             ' Two profiles map to AVI and two to MP4. Which codec they get is decided after the
             ' mode defaults further down. A profile not listed leaves the container unchanged.
-            Select Case strarraycheck
+            Select Case Convert.ToString(.Profiles.SelectedItem)
                 Case "MP4 (MPEG4)"
                     .Containerbox.SelectedItem = "MP4"
                 Case "AVI (Xvid)"
@@ -472,8 +467,7 @@ Module Comboxd
             ' This runs after the container and mode defaults on purpose. The container handler
             ' picks Xvid for AVI and MPEG 4 (Part 2) for MP4. These two profiles share those
             ' containers, so their own codec has to be applied last.
-            Dim strarraycheck1 As String = Convert.ToString(.Profiles.SelectedItem)
-            Select Case strarraycheck1
+            Select Case Convert.ToString(.Profiles.SelectedItem)
                 Case "AVI (Microsoft MPEG 4 v3)"
                     .VideoCodec.SelectedItem = "Microsoft MPEG 4 v3"
                     .VideoCodec_sI(sender, e)
@@ -525,11 +519,10 @@ Module Comboxd
 
     Public Sub AcontBoxSelectedIndexChanged()
         With Hello
-            Dim strarraycheck As String = Convert.ToString(.AcontBox.SelectedItem)
             ' Every case rebuilds the audio codec and extension lists and adds an item before
             ' selecting it. A format that matches no case leaves both lists and extention as they
             ' were.
-            Select Case strarraycheck
+            Select Case Convert.ToString(.AcontBox.SelectedItem)
                 Case "MP3 (MPEG)"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
