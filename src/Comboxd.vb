@@ -175,7 +175,7 @@ Module Comboxd
                     addcbox(.AudioCodec, "AAC")
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "AC3")
-                    .AudioCodec.SelectedItem = ("AAC")
+                    .AudioCodec.SelectedItem = "AAC"
                     vcodec = " -vcodec mpeg4"
                 Case "H.264"
                     clearcbox(.AudioCodec)
@@ -183,12 +183,12 @@ Module Comboxd
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "AC3")
                     addcbox(.AudioCodec, "MP2")
-                    .AudioCodec.SelectedItem = ("AAC")
+                    .AudioCodec.SelectedItem = "AAC"
                     vcodec = " -vcodec libx264"
                 Case "H.263"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "AAC")
-                    .AudioCodec.SelectedItem = ("AAC")
+                    .AudioCodec.SelectedItem = "AAC"
                     vcodec = " -vcodec h263"
                 Case "Xvid"
                     ' MP3 is selected as soon as it is added. The later additions do not change
@@ -196,7 +196,7 @@ Module Comboxd
                     vcodec = " -vcodec libxvid"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
                     addcbox(.AudioCodec, "AC3")
                     addcbox(.AudioCodec, "AAC")
                 Case "WM Video 7"
@@ -204,52 +204,52 @@ Module Comboxd
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "WM Audio 1")
                     addcbox(.AudioCodec, "WM Audio 2")
-                    .AudioCodec.SelectedItem = ("WM Audio 2")
+                    .AudioCodec.SelectedItem = "WM Audio 2"
                 Case "WM Video 8"
                     vcodec = " -vcodec wmv2"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "WM Audio 1")
                     addcbox(.AudioCodec, "WM Audio 2")
-                    .AudioCodec.SelectedItem = ("WM Audio 2")
+                    .AudioCodec.SelectedItem = "WM Audio 2"
                 Case "Theora"
                     vcodec = " -vcodec libtheora"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "FLAC")
-                    .AudioCodec.SelectedItem = ("FLAC")
+                    .AudioCodec.SelectedItem = "FLAC"
                 Case "MPEG 1"
                     vcodec = " -vcodec mpeg1video"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
                 Case "MPEG 2"
                     vcodec = " -vcodec mpeg2video"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "MP2")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
                 Case "Microsoft MPEG 4 v3"
                     vcodec = " -vcodec msmpeg4"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "AC3")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
                 Case "Microsoft MPEG 4 v2"
                     vcodec = " -vcodec msmpeg4v2"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "AC3")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
                 Case "MJPEG"
                     vcodec = " -vcodec mjpeg"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "16-bit PCM LE")
-                    .AudioCodec.SelectedItem = ("16-bit PCM LE")
+                    .AudioCodec.SelectedItem = "16-bit PCM LE"
                 Case "Flash Video"
                     vcodec = " -vcodec flv"
                     clearcbox(.AudioCodec)
                     addcbox(.AudioCodec, "MP3")
                     addcbox(.AudioCodec, "AAC")
-                    .AudioCodec.SelectedItem = ("MP3")
+                    .AudioCodec.SelectedItem = "MP3"
             End Select
             ' Called directly so Acodec follows the audio codec just selected above. Without it,
             ' Acodec could keep the value from the previous video codec.
