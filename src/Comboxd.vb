@@ -349,7 +349,7 @@ Module Comboxd
                     .Containerbox.Visible = True
                     .AcontBox.Visible = False
                     enablebox()
-                    hi2(sender, e)
+                    applyboxes(sender, e)
                     .Lablol1.Text = "Container"
                 Case "Device Mode"
                     clearcbox(.ExtentionBox)
@@ -388,7 +388,7 @@ Module Comboxd
                     ' MP3 (MPEG) is chosen before AcontBoxSelectedIndexChanged is called directly.
                     ' That call then fills the audio codec and extension lists and sets extention.
                     .AcontBox.SelectedItem = "MP3 (MPEG)"
-                    hi2(sender, e)
+                    applyboxes(sender, e)
                     .AcontBox_SelectedIndexChanged(sender, e)
                     .Lablol1.Text = "Format"
                     .ComboBox4.Items.Clear()
@@ -451,7 +451,7 @@ Module Comboxd
                 .VideoBitrate.Value = 1000
                 .AudioBitrate.SelectedItem = "256"
                 .SampleBox.SelectedItem = "44100"
-                hi2(sender, e)
+                applyboxes(sender, e)
                 disablebox()
             ElseIf .ModeBox.SelectedItem.ToString = "HD Mode" Then
 
@@ -461,7 +461,7 @@ Module Comboxd
                 .VideoBitrate.Value = 10000
                 .AudioBitrate.SelectedItem = "320"
                 .SampleBox.SelectedItem = "44100"
-                hi2(sender, e)
+                applyboxes(sender, e)
                 disablebox()
             End If
             ' This runs after the container and mode defaults on purpose. The container handler
@@ -511,7 +511,7 @@ Module Comboxd
             End Select
             ' The container handler picks its own default codec, so the maker's codec comes last,
             ' as the profile codecs do.
-            hi2(sender, e)
+            applyboxes(sender, e)
             .VideoCodec.SelectedItem = codec
             disablebox()
         End With

@@ -83,7 +83,7 @@ Module processes
     ''' Replays the main window's selection handlers, in this order, with the caller's sender and
     ''' arguments.
     ''' </summary>
-    Sub hi2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Sub applyboxes(ByVal sender As Object, ByVal e As System.EventArgs)
         With Hello
             .ExtentionBox_SelectedIndexChanged(sender, e)
             .ContainerBox_sI(sender, e)
