@@ -163,7 +163,7 @@ Module Comboxd
             ' Called directly so that vcodec and the audio codec list match the codec now shown.
             ' This also happens when no container case matched and the video list was left
             ' unchanged.
-            .VideoCodec_sI(sender, e)
+            .VideoCodec_SelectedIndexChanged(sender, e)
         End With
     End Sub
 
@@ -253,7 +253,7 @@ Module Comboxd
             End Select
             ' Called directly so Acodec follows the audio codec just selected above. Without it,
             ' Acodec could keep the value from the previous video codec.
-            .Audio_selecteditem(sender, e)
+            .AudioCodec_SelectedIndexChanged(sender, e)
         End With
     End Sub
 
@@ -470,12 +470,13 @@ Module Comboxd
             Select Case Convert.ToString(.Profiles.SelectedItem)
                 Case "AVI (Microsoft MPEG 4 v3)"
                     .VideoCodec.SelectedItem = "Microsoft MPEG 4 v3"
-                    .VideoCodec_sI(sender, e)
+                    .VideoCodec_SelectedIndexChanged(sender, e)
                 Case "MP4 (H.264)"
                     .VideoCodec.SelectedItem = "H.264"
-                    .VideoCodec_sI(sender, e)
-                    ' Acodec is cleared after VideoCodec_sI has run, so whatever audio argument
-                    ' that chain set is dropped for this profile, and no -acodec argument remains.
+                    .VideoCodec_SelectedIndexChanged(sender, e)
+                    ' Acodec is cleared after VideoCodec_SelectedIndexChanged has run, so whatever
+                    ' audio argument that chain set is dropped for this profile, and no -acodec
+                    ' argument remains.
                     Acodec = ""
             End Select
         End With

@@ -29,15 +29,15 @@ Public Class Hello
         AcontBoxSelectedIndexChanged()
     End Sub
 
-    Public Sub ContainerBox_sI(sender As System.Object, e As System.EventArgs) Handles Containerbox.SelectedIndexChanged
+    Public Sub Containerbox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Containerbox.SelectedIndexChanged
         ContainerboxSelectedIndexChanged(sender, e)
     End Sub
 
-    Public Sub VideoCodec_sI(sender As System.Object, e As System.EventArgs) Handles VideoCodec.SelectedIndexChanged
+    Public Sub VideoCodec_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles VideoCodec.SelectedIndexChanged
         VideoCodecSelectedIndexChanged(sender, e)
     End Sub
 
-    Public Sub Audio_selecteditem(sender As System.Object, e As System.EventArgs) Handles AudioCodec.SelectedIndexChanged
+    Public Sub AudioCodec_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles AudioCodec.SelectedIndexChanged
         AudioCodecSelectedIndexChanged()
     End Sub
 
@@ -62,7 +62,7 @@ Public Class Hello
         Achannels = " -ac " & ChannelsBox.Text.Split(" "c)(0)
     End Sub
 
-    Public Sub FrameBox_index(sender As System.Object, e As System.EventArgs) Handles Framebox.SelectedIndexChanged
+    Public Sub Framebox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Framebox.SelectedIndexChanged
         framerate = " -r " & Framebox.Text.Split(" "c)(0)
     End Sub
 

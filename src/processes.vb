@@ -86,10 +86,10 @@ Module processes
     Sub applyboxes(ByVal sender As Object, ByVal e As System.EventArgs)
         With Hello
             .ExtentionBox_SelectedIndexChanged(sender, e)
-            .ContainerBox_sI(sender, e)
+            .Containerbox_SelectedIndexChanged(sender, e)
             .SizeBox_SelectedIndexChanged(sender, e)
             .Channels_SelectedIndexChanged(sender, e)
-            .FrameBox_index(sender, e)
+            .Framebox_SelectedIndexChanged(sender, e)
 
         End With
     End Sub
