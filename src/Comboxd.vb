@@ -310,7 +310,7 @@ Module Comboxd
                     ' share all the settings in this block, and their defaults differ only inside
                     ' ProfilesBoxSelectedIndexChanged.
                     .profiles_SelectedIndexChanged(sender, e)
-                    .Lablol1.Text = "Container"
+                    .ContainerLabel.Text = "Container"
                     .ComboBox6.SelectedIndex = 0
                     .Timer5.Enabled = False
                     .Timer6.Enabled = False
@@ -330,7 +330,7 @@ Module Comboxd
                     .AcontBox.Visible = False
                     .Label23.Visible = False
                     .profiles_SelectedIndexChanged(sender, e)
-                    .Lablol1.Text = "Container"
+                    .ContainerLabel.Text = "Container"
                     .ComboBox6.SelectedIndex = 0
                     .Timer5.Enabled = False
                     .Timer6.Enabled = False
@@ -350,7 +350,7 @@ Module Comboxd
                     .AcontBox.Visible = False
                     enablebox()
                     applyboxes(sender, e)
-                    .Lablol1.Text = "Container"
+                    .ContainerLabel.Text = "Container"
                 Case "Device Mode"
                     clearcbox(.ExtentionBox)
                     .Profiles.Visible = False
@@ -366,7 +366,7 @@ Module Comboxd
                     .MakerBox.SelectedIndex = 0
                     .DeviceBox.SelectedIndex = 0
                     .MakerBox_SelectedIndexChanged(sender, e)
-                    .Lablol1.Text = "Container"
+                    .ContainerLabel.Text = "Container"
                     .ComboBox4.Items.Clear()
                     .ComboBox2.Enabled = True
                     .ComboBox2.SelectedIndex = 0
@@ -390,7 +390,7 @@ Module Comboxd
                     .AcontBox.SelectedItem = "MP3 (MPEG)"
                     applyboxes(sender, e)
                     .AcontBox_SelectedIndexChanged(sender, e)
-                    .Lablol1.Text = "Format"
+                    .ContainerLabel.Text = "Format"
                     .ComboBox4.Items.Clear()
                     .ComboBox4.Items.Add("MP3")
                     .ComboBox4.Items.Add("MP2")

@@ -29,7 +29,7 @@ Partial Class Hello
         Me.Profiles = New System.Windows.Forms.ComboBox()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.MakerBox = New System.Windows.Forms.ComboBox()
-        Me.Lablol1 = New System.Windows.Forms.Label()
+        Me.ContainerLabel = New System.Windows.Forms.Label()
         Me.Containerbox = New System.Windows.Forms.ComboBox()
         Me.AcontBox = New System.Windows.Forms.ComboBox()
         Me.Label23 = New System.Windows.Forms.Label()
@@ -132,13 +132,13 @@ Partial Class Hello
         Me.MakerBox.Size = New System.Drawing.Size(180, 21)
         Me.MakerBox.TabIndex = 5
         '
-        'Lablol1
+        'ContainerLabel
         '
-        Me.Lablol1.AutoSize = True
-        Me.Lablol1.Location = New System.Drawing.Point(12, 45)
-        Me.Lablol1.Name = "Lablol1"
-        Me.Lablol1.TabIndex = 6
-        Me.Lablol1.Text = "Container"
+        Me.ContainerLabel.AutoSize = True
+        Me.ContainerLabel.Location = New System.Drawing.Point(12, 45)
+        Me.ContainerLabel.Name = "ContainerLabel"
+        Me.ContainerLabel.TabIndex = 6
+        Me.ContainerLabel.Text = "Container"
         '
         'Containerbox
         '
@@ -529,7 +529,7 @@ Partial Class Hello
         Me.Controls.Add(Me.Label23)
         Me.Controls.Add(Me.AcontBox)
         Me.Controls.Add(Me.Containerbox)
-        Me.Controls.Add(Me.Lablol1)
+        Me.Controls.Add(Me.ContainerLabel)
         Me.Controls.Add(Me.MakerBox)
         Me.Controls.Add(Me.Label24)
         Me.Controls.Add(Me.Profiles)
@@ -553,7 +553,7 @@ Partial Class Hello
     Friend WithEvents Profiles As System.Windows.Forms.ComboBox
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents MakerBox As System.Windows.Forms.ComboBox
-    Friend WithEvents Lablol1 As System.Windows.Forms.Label
+    Friend WithEvents ContainerLabel As System.Windows.Forms.Label
     Friend WithEvents Containerbox As System.Windows.Forms.ComboBox
     Friend WithEvents AcontBox As System.Windows.Forms.ComboBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
